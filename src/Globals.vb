@@ -1,0 +1,4 @@
+Module Globals
+    Public Cl As String
+    Public TooltipHeight As Double = 200
+End Module
